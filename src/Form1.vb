@@ -69,8 +69,8 @@ Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Stops both timers and the audio, hides the status labels and resets the counter to 1, so
-    ''' Start begins again from prompt 1.
+    ''' Stops both timers and the audio, hides the status labels, puts the countdown back at 20 and
+    ''' resets the counter to 1, so Start begins again from prompt 1 with a full answer window.
     ''' </summary>
     Private Sub Normal()
         Timer1.Enabled = False
@@ -79,6 +79,7 @@ Public Class Form1
         Label1.Visible = False
 
         Label2.Visible = False
+        Label2.Text = 20
         Button1.Text = "Start"
         TextBox1.Text = 1
         PictureBox2.Visible = False
