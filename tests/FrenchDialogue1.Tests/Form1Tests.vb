@@ -1,5 +1,4 @@
 Imports System.Reflection
-Imports System.Windows.Forms
 Imports Microsoft.VisualBasic.ApplicationServices
 Imports Xunit
 Imports French_Dialogue_1
