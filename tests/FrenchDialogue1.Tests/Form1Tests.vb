@@ -7,7 +7,7 @@ Public Class Form1Tests
 
     Private Const Hidden As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
 
-    ' Job 1: the window that My.Application makes its main form opens with its resources.
+    ' The window that My.Application makes its main form opens with its resources.
     <Fact>
     Public Sub MainFormOpensWithItsResources()
         Dim app = French_Dialogue_1.My.MyProject.Application
@@ -23,7 +23,7 @@ Public Class Form1Tests
         form.Close()
     End Sub
 
-    ' Job 2: the Start button and the play icon each begin a session; the play icon does nothing
+    ' The Start button and the play icon each begin a session; the play icon does nothing
     ' while one runs.
     <Theory>
     <InlineData("Button1")>
@@ -45,7 +45,7 @@ Public Class Form1Tests
         End Using
     End Sub
 
-    ' Job 3: each prompt is followed by a 20-second answer window, then the next prompt; after the
+    ' Each prompt is followed by a 20-second answer window, then the next prompt; after the
     ' fifth answer window the window is back at Start.
     <Fact>
     Public Sub AnswerWindowsLeadThroughFivePromptsBackToStart()
@@ -80,7 +80,7 @@ Public Class Form1Tests
         End Using
     End Sub
 
-    ' Job 4: the Stop button and the stop icon each end a session at once, so that the next Start
+    ' The Stop button and the stop icon each end a session at once, so that the next Start
     ' begins at prompt 1 with a full answer window.
     <Theory>
     <InlineData("Button1")>
